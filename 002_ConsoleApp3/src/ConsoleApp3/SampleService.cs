@@ -22,5 +22,10 @@ namespace ConsoleApp3
                 return 1000;
             }
         }
+
+        public int add(int a, int b)
+        {
+            return a + b;
+        }
     }
 }

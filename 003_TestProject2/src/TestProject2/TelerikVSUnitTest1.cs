@@ -62,6 +62,14 @@ namespace TestProject2
 
         #region Additional test attributes
 
+        //Use TestInitialize to run code before running each test
+        [TestInitialize()]
+        public void MyTestInitialize()
+        {
+            // Starts the WebAii framework before each test, so that Manager is ready.
+            this.Initialize();
+        }
+
         ////Use TestCleanup to run code after each test has run
         [TestCleanup()]
         public void MyTestCleanup()
