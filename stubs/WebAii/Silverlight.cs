@@ -111,13 +111,9 @@ namespace ArtOfTest.WebAii.Silverlight.UI
     public class RepeatButton : FrameworkElement { }
     public class TabControl : FrameworkElement { }
     public class TabItem : FrameworkElement { }
+    public class TextBlock : FrameworkElement { }
     public class ToggleButton : FrameworkElement { }
     public class VirtualizingStackPanel : FrameworkElement { }
-
-    public class TextBlock : FrameworkElement
-    {
-        public string Text => this["text"] ?? "";
-    }
 
     public class TextBox : FrameworkElement
     {
