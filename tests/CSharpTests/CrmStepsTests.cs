@@ -2,6 +2,7 @@ using System;
 using System.IO;
 using System.Linq;
 using System.Text.RegularExpressions;
+using System.Threading.Tasks;
 using System.Xml.Linq;
 using ArtOfTest.WebAii.Controls.HtmlControls;
 using ArtOfTest.WebAii.Core;
@@ -55,15 +56,31 @@ namespace CSharpTests
         }
 
         [Test]
-        public void SelectAccountTypeByName_TakesTheNamedTypeElseTheFirstOption()
+        public void SelectByName_TakesTheNamedTypeAndFailsOnANameNotInTheList()
         {
             Run(0, "Accounts", "Select_Type_Association");
+            Browser form = Manager.Current.ActiveBrowser.Frames.ById("contentIFrame1");
             HtmlSelect type = new Pages(Manager.Current).AccountTestAccount.FrameContentIFrame1.NewAccounttypeISelect;
             Assert.That(Selected(type), Is.EqualTo("Association"));
 
-            new Accounts().SelectAccountTypeByName("Gold", Manager.Current.ActiveBrowser.Frames.ById("contentIFrame1"));
+            Assert.Throws<ArtOfTest.Common.UnitTesting.AssertException>(() => new Accounts().SelectAccountTypeByName("Gold", form));
+            Assert.Throws<ArtOfTest.Common.UnitTesting.AssertException>(() => new Accounts().SelectAccountSubTypeByName("Gold", form));
 
-            Assert.That(Selected(type), Is.EqualTo(""));
+            Assert.That(Selected(type), Is.EqualTo("Association"));
+        }
+
+        // The ribbon's button renders a moment after the page: the step looks again until it is there.
+        [Test]
+        public void Advanced_Find_ClicksTheButtonOnceItIsRendered()
+        {
+            WithPage(page => page.Descendants("span").Single(s => s.Attribute("command") != null).Remove(),
+                () => Run(0, "Advanced_Find", "WebTest_CodedStep0"));
+            Browser browser = Manager.Current.ActiveBrowser;
+            Task rendered = Task.Delay(1500).ContinueWith(_ => browser.NavigateTo(Site));
+
+            new Advanced_Find().Advanced_Find_CodedStep();
+
+            rendered.Wait();
         }
 
         [Test]
@@ -77,13 +94,20 @@ namespace CSharpTests
         }
 
         [Test]
-        public void VerifyNoUnsavedChanges_FailsWhenTheFooterHoldsText()
+        public void Checks_FailWhenThePageShowsAnotherValue()
         {
             string output = null;
             WithPage(page => page.Descendants("div").Single(d => (string)d.Attribute("id") == "footer_statuscontrol").Value = "unsaved changes",
                 () => output = Run(1, "Accounts", "WebTest_CodedStep6"));
-
             Assert.That(output, Does.Contain("Verify NO unsaved changes ... FAILED").And.Contain("footer status not empty"));
+
+            WithPage(page => page.Descendants("div").Single(d => (string)d.Attribute("class") == "ms-crm-Inline-Value").Value = "Corporate",
+                () => output = Run(1, "Accounts", "Select_Type_Association"));
+            Assert.That(output, Does.Contain("FAILED").And.Contain("Expected <Association>, actual <Corporate>"));
+
+            WithPage(page => page.Descendants("span").Single(s => (string)s.Attribute("class") == "ms-crm-Lookup-Item-Read").Value = "crmusr User104",
+                () => output = Run(1, "Accounts", "WebTest_CodedStep7"));
+            Assert.That(output, Does.Contain("Click on Owner field ... FAILED").And.Contain("Expected <crmusr User103>, actual <crmusr User104>"));
         }
 
         // The text of the select's selected option, or null when none is selected.

@@ -135,7 +135,7 @@ namespace TestProject2
                     i++;
 
                 }
-                Assert.Equals(typeName, selectType);
+                Assert.AreEqual(typeName, selectType);
             }
             else
             {
@@ -159,7 +159,7 @@ namespace TestProject2
 
             if (!requestedType.ToLower().Equals("random"))
             {
-                Assert.Equals(typeName, accountTypeRefLine.InnerText.ToString());
+                Assert.AreEqual(typeName, accountTypeRefLine.InnerText.ToString());
 
             }
         }
@@ -197,7 +197,7 @@ namespace TestProject2
                     i++;
 
                 }
-                Assert.Equals(subtypeName, selectSubType);
+                Assert.AreEqual(subtypeName, selectSubType);
             }
             else
             {
@@ -279,7 +279,7 @@ namespace TestProject2
             Assert.IsNotNull(owner);
             HtmlSpan assignLink = owner.Find.ByAttributes<HtmlSpan>("class=ms-crm-Lookup-Item-Read");
             Assert.IsNotNull(assignLink);
-            Assert.Equals("crmusr User103", assignLink.InnerText.ToString());
+            Assert.AreEqual("crmusr User103", assignLink.InnerText.ToString());
 
         }
 

@@ -79,11 +79,11 @@ namespace TestProject2
             {
                 HtmlControl basicTab = this.Pages.WorkplaceMenu.CRMRibbonManager.Find.ById<HtmlControl>("Mscrm.BasicHomeTab.Tools.AdvancedFind");
 
-                advancedFind = basicTab.Find.ByExpression<HtmlSpan>("command=|NoRelationship||Mscrm.OpenAdvancedFind");
-                advancedFind.Click();
+                advancedFind = basicTab?.Find.ByExpression<HtmlSpan>("command=|NoRelationship||Mscrm.OpenAdvancedFind");
+                advancedFind?.Click();
                 System.Threading.Thread.Sleep(1000);
             }
-            while (advancedFind.Equals(null) && attempt < 30);
+            while (advancedFind == null && ++attempt < 30);
 
             Assert.IsNotNull(advancedFind);
         }

@@ -48,9 +48,11 @@ namespace TestProject2
         [CodedStep(@"Check used memory")]
         public void MainTest_CheckMemory()
         {
-            Process process = Process.GetProcessesByName("ArtOfTest.Runner")[0];
+            Process[] processes = Process.GetProcessesByName("ArtOfTest.Runner");
+            Process process = processes[0];
             process.Refresh();
             LogMessageToFile((process.WorkingSet64/1024/1024).ToString());
+            Array.ForEach(processes, p => p.Dispose());
             Thread.Sleep(1000);
         }
         public static void LogMessageToFile(String msg)

@@ -179,6 +179,7 @@ namespace TestProject2
             catch (TimeoutException ex)
             {
                 Log.WriteLine("Listbox : " + ex);
+                throw;
             }
         }
 
