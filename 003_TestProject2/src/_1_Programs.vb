@@ -52,22 +52,22 @@ Public Class _1_Programs
     Public Sub _11Programs_CodedStep2()
         ' Reads column "shname" of the bound data row, so the column name must match the data
         ' source.
-        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtNameTextbox.Text = CStr(Data("shname"))
+        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtNameTextbox.Text = Data("shname")
     End Sub
 
     <CodedStep("Type 'Along' into TxtLongNameTextbox", RequiresSilverlight:=True)> _
     Public Sub _11Programs_CodedStep3()
-        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtLongNameTextbox.Text = CStr(Data("lgname"))
+        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtLongNameTextbox.Text = Data("lgname")
     End Sub
 
     <CodedStep("Type 'Descrptin' into Item2Textbox_1", RequiresSilverlight:=True)> _
     Public Sub _11Programs_CodedStep4()
-        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Textbox_1.Text = CStr(Data("Desc"))
+        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Textbox_1.Text = Data("Desc")
     End Sub
 
     <CodedStep("Type 'Abr' into TxtAbbreviationTextbox", RequiresSilverlight:=True)> _
     Public Sub _11Programs_CodedStep5()
-        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtAbbreviationTextbox.Text = CStr(Data("Abr"))
+        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtAbbreviationTextbox.Text = Data("Abr")
     End Sub
 
     <CodedStep("Type 'http://www.programs.' into Item5Textbox", RequiresSilverlight:=True)> _
@@ -84,7 +84,7 @@ Public Class _1_Programs
         If Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item1Checkbox_0.IsChecked = False Then
             Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item1Checkbox_0.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
-            Assert.AreEqual(Of Nullable(Of Boolean))(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item1Checkbox_0.IsChecked, "Property did not satisfy constraint")
+            Assert.AreEqual(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item1Checkbox_0.IsChecked, "Property did not satisfy constraint")
         End If
     End Sub
 
@@ -93,7 +93,7 @@ Public Class _1_Programs
         If Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Checkbox_0.IsChecked = False Then
             Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Checkbox_0.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
-            Assert.AreEqual(Of Nullable(Of Boolean))(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Checkbox_0.IsChecked, "Property did not satisfy constraint")
+            Assert.AreEqual(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Checkbox_0.IsChecked, "Property did not satisfy constraint")
         End If
     End Sub
 
@@ -115,7 +115,7 @@ Public Class _1_Programs
         If Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked = False Then
             Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
-            Assert.AreEqual(Of Nullable(Of Boolean))(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
+            Assert.AreEqual(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
         End If
     End Sub
 
@@ -165,7 +165,7 @@ Public Class _1_Programs
         If Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked = False Then
             Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
-            Assert.AreEqual(Of Nullable(Of Boolean))(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
+            Assert.AreEqual(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
         End If
     End Sub
 
@@ -174,7 +174,7 @@ Public Class _1_Programs
         If Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsBillingReadyCheckbox.IsChecked = False Then
             Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsBillingReadyCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
-            Assert.AreEqual(Of Nullable(Of Boolean))(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsBillingReadyCheckbox.IsChecked, "Property did not satisfy constraint")
+            Assert.AreEqual(True, Me.Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsBillingReadyCheckbox.IsChecked, "Property did not satisfy constraint")
         End If
     End Sub
 

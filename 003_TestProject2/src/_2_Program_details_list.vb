@@ -45,6 +45,6 @@ Public Class _2_Program_details_list
     Public Sub _12Program_details_list_CodedStep2()
         ' Search text comes from data column "search". The box is not cleared, so the typed text
         ' is added after anything already in it.
-        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtQuickSearchWatermarkedtextbox_0.User.TypeText(CStr(Data("search")), 50)
+        Me.Pages.PolarisBuildPolarisQA.SilverlightApp.TxtQuickSearchWatermarkedtextbox_0.User.TypeText(Data("search"), 50)
     End Sub
 End Class

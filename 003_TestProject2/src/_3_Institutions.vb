@@ -39,7 +39,7 @@ Public Class _3_Institutions
 	Public Sub _13Institutions_CodedStep()
 			' Index 0 here differs from the student steps, which pick index 1 in the same
 			' combobox.
-			CType(Me.Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox)().SelectedIndex = 0
+			Me.Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox)().SelectedIndex = 0
 	End Sub
 	
 	<CodedStep("LeftClick on Item0Checkbox", RequiresSilverlight:= True)>

@@ -41,13 +41,13 @@ Public Class _4_Templates
 	Public Sub _14Templates_CodedStep()
 			' Setting SelectedIndex picks an item by its position in the list, so reordering the
 			' list's items changes what this selects.
-			CType(Me.Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox)().SelectedIndex = 0
+			Me.Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox)().SelectedIndex = 0
 	End Sub
 	
 	<CodedStep("Open ComboBox 'CboFunctionalUnitTypeCombobox'.", RequiresSilverlight:= True)>
 	Public Sub _14Templates_CodedStep1()
 			' Index 3 is a position, not a value.
-			CType(Me.Pages.PolarisBuildPolarisQA.SilverlightApp.CboFunctionalUnitTypeCombobox, FrameworkElement).CastAs(Of ComboBox)().SelectedIndex = 3
+			Me.Pages.PolarisBuildPolarisQA.SilverlightApp.CboFunctionalUnitTypeCombobox.CastAs(Of ComboBox)().SelectedIndex = 3
 	End Sub
 	
 	<CodedStep("Open ComboBox 'CboProgramTypeCieecombobox'.", RequiresSilverlight:= True)>

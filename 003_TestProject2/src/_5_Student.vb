@@ -34,6 +34,6 @@ Public Class _5_Student
 	<CodedStep("Open ComboBox 'IcUserTypesCombobox'.", RequiresSilverlight:= True)>
 	Public Sub _15Student_CodedStep()
 			' Index 1 here differs from the other steps, which pick index 0 in this combobox.
-			CType(Me.Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox)().SelectedIndex = 1
+			Me.Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox)().SelectedIndex = 1
 	End Sub
 End Class

@@ -46,7 +46,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     Public Sub Change_Reason_CodedStep()
 
         ' The item is chosen by position, so reordering the list changes which value is picked.
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox).SelectedIndex = 0
+        Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox).SelectedIndex = 0
 
     End Sub
 
@@ -95,7 +95,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
         ' leaves it ticked. The 6,9 pixel offset is measured from the element's top-left corner
         ' and must land on its clickable area.
         If (Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked = False) Then
-            CType(Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox, FrameworkElement).User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
+            Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
             Assert.AreEqual(True, Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
         End If

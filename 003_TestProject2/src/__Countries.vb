@@ -43,7 +43,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     <CodedStep("Open ComboBox 'IcUserTypesCombobox'.", RequiresSilverlight:=True)> _
     Public Sub _9Countries_CodedStep()
 
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox).SelectedIndex = 0
+        Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox).SelectedIndex = 0
 
     End Sub
 
@@ -88,7 +88,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     Public Sub _9Countries_CodedStep5()
 
         ' The literal "Abr" is typed here, not a data column, at 50 ms per key.
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Textbox_0, FrameworkElement).User.TypeText("Abr", 50)
+        Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Textbox_0.User.TypeText("Abr", 50)
 
     End Sub
 
@@ -104,7 +104,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
 
         ' The box is clicked only while unchecked, because each click toggles it.
         If (Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfBirthCheckbox.IsChecked = False) Then
-            CType(Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfBirthCheckbox, FrameworkElement).User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
+            Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfBirthCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
             Assert.AreEqual(True, Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfBirthCheckbox.IsChecked, "Property did not satisfy constraint")
         End If
@@ -116,7 +116,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
 
         ' This uses the same guard as the birth box, so the residence box ends up ticked.
         If (Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfResidenceCheckbox.IsChecked = False) Then
-            CType(Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfResidenceCheckbox, FrameworkElement).User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
+            Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfResidenceCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
             Assert.AreEqual(True, Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfResidenceCheckbox.IsChecked, "Property did not satisfy constraint")
         End If
@@ -128,7 +128,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
 
         ' This uses the same guard for citizenship, so all three usage boxes end up ticked.
         If (Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfCitizenshipCheckbox.IsChecked = False) Then
-            CType(Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfCitizenshipCheckbox, FrameworkElement).User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
+            Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfCitizenshipCheckbox.User.Click(MouseClickType.LeftClick, 6, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
             Assert.AreEqual(True, Pages.PolarisBuildPolarisQA.SilverlightApp.ChkCountryOfCitizenshipCheckbox.IsChecked, "Property did not satisfy constraint")
         End If

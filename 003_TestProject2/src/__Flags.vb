@@ -44,7 +44,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     Public Sub Flag_CodedStep()
 
         ' Picks the first user type by index. This depends on the list order.
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox).SelectedIndex = 0
+        Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox).SelectedIndex = 0
 
     End Sub
 
@@ -55,7 +55,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
         ' it. This control uses an offset of 28,9 pixels rather than 6,9, since the point is
         ' relative to this element's own top-left corner.
         If (Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked = False) Then
-            CType(Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox, FrameworkElement).User.Click(MouseClickType.LeftClick, 28, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
+            Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.User.Click(MouseClickType.LeftClick, 28, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
             Assert.AreEqual(True, Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
         End If
@@ -83,7 +83,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
         ' The same guard is repeated for the second record so that the click cannot clear a box
         ' already left ticked.
         If (Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked = False) Then
-            CType(Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox, FrameworkElement).User.Click(MouseClickType.LeftClick, 28, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
+            Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.User.Click(MouseClickType.LeftClick, 28, 9, OffsetReference.TopLeftCorner, ActionPointUnitType.Pixel, System.Windows.Forms.Keys.None)
         Else
             Assert.AreEqual(True, Pages.PolarisBuildPolarisQA.SilverlightApp.ChkIsActiveCheckbox.IsChecked, "Property did not satisfy constraint")
         End If

@@ -42,7 +42,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     <CodedStep("Open ComboBox 'IcUserTypesCombobox'.", RequiresSilverlight:=True)> _
     Public Sub Seasons_CodedStep()
 
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox).SelectedIndex = 0
+        Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox).SelectedIndex = 0
 
     End Sub
 

@@ -42,7 +42,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     <CodedStep("Open ComboBox 'IcUserTypesCombobox'.", RequiresSilverlight:=True)> _
     Public Sub _7Statements_CodedStep()
 
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox, FrameworkElement).CastAs(Of ComboBox).SelectedIndex = 0
+        Pages.PolarisBuildPolarisQA.SilverlightApp.IcUserTypesCombobox.CastAs(Of ComboBox).SelectedIndex = 0
 
     End Sub
 
@@ -58,7 +58,7 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     Public Sub _7Statements_CodedStep2()
 
         ' Index 2 is the third entry of this list.
-        CType(Pages.PolarisBuildPolarisQA.SilverlightApp.CboProgramTypeCombobox, FrameworkElement).CastAs(Of ComboBox).SelectedIndex = 2
+        Pages.PolarisBuildPolarisQA.SilverlightApp.CboProgramTypeCombobox.CastAs(Of ComboBox).SelectedIndex = 2
 
     End Sub
 
