@@ -50,11 +50,10 @@ Inherits ArtOfTest.WebAii.Design.BaseWebAiiTest
     <CodedStep("radtreeviewitem: item 'Countries' select action.", RequiresSilverlight:=True)> _
     Public Sub _9Countries_CodedStep1()
 
-        ' This blocks for up to 10000 ms (10 s) until the pane's tab text matches "Countries". The
-        ' pane is cast to RadTabItem to read ItemText. The comparison mode is passed as a raw enum
-        ' value.
+        ' This blocks for up to 10000 ms (10 s) until the pane's tab text contains "Countries". The
+        ' pane is cast to RadTabItem to read ItemText.
         Wait.For(Of RadPane)( _
-            Function(pane As RadPane) CompareUtils.StringCompare(CType(pane, RadTabItem).ItemText, "Countries", CType(1, StringCompareType)), _
+            Function(pane As RadPane) CompareUtils.StringCompare(CType(pane, RadTabItem).ItemText, "Countries", StringCompareType.Contains), _
             Pages.PolarisBuildPolarisQA.SilverlightApp.Item2Radpane, False, 10000)
 
     End Sub
