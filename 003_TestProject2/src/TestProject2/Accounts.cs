@@ -76,10 +76,10 @@ namespace TestProject2
             int row = rowNum;
 
             System.Threading.Thread.Sleep(2000);
-            Browser bb = this.ActiveBrowser.Frames[0];
+            Browser gridFrame = this.ActiveBrowser.Frames[0];
 
 
-            HtmlTable gridTable = bb.Find.ById<HtmlTable>("gridBodyTable");
+            HtmlTable gridTable = gridFrame.Find.ById<HtmlTable>("gridBodyTable");
             Assert.IsNotNull(gridTable);
 
             IList<HtmlTableRow> rows = gridTable.Find.AllByTagName<HtmlTableRow>("tr");
@@ -116,7 +116,6 @@ namespace TestProject2
             HtmlSelect accountType = accountTypeDiv.Find.ById<HtmlSelect>("new_accounttype_i");
 
             Assert.IsNotNull(accountType);
-            string requestedType = typeName;
             string selectType = "";
             int typeFoundAt = 0;
             int i = 0;
@@ -157,9 +156,9 @@ namespace TestProject2
             accountTypeDiv = xframe.Find.ById<HtmlDiv>("new_accounttype");
             accountTypeRefLine = accountTypeDiv.Find.ByExpression<HtmlDiv>("class=ms-crm-Inline-Value");
 
-            if (!requestedType.ToLower().Equals("random"))
+            if (!typeName.ToLower().Equals("random"))
             {
-                Assert.AreEqual(typeName, accountTypeRefLine.InnerText.ToString());
+                Assert.AreEqual(typeName, accountTypeRefLine.InnerText);
 
             }
         }
@@ -178,7 +177,6 @@ namespace TestProject2
             if (accountSubType.Options.Count() < 2)
                 return;
 
-            string requestedSubType = subtypeName;
             string selectSubType = "";
             int subTypeFoundAt = 0;
             int i = 0;
@@ -253,11 +251,11 @@ namespace TestProject2
             this.Pages.AccountTestAccount.Save.Click();
             int count = 0;
             // wait for saving to start
-            while (++count < 10 && this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.ToString().Length > 0)
+            while (++count < 10 && this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.Length > 0)
                 System.Threading.Thread.Sleep(1000);
 
             Assert.AreEqual(true, this.Pages.AccountTestAccount.FrameContentIFrame1.SavefooterStatuscontrolImage.IsVisible(), "Save icon not visible");
-            Assert.AreEqual("", this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.ToString(), "footer status not empty");
+            Assert.AreEqual("", this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText, "footer status not empty");
 
         }
 
@@ -265,7 +263,7 @@ namespace TestProject2
         public void WebTest_CodedStep6()
         {
             Assert.AreEqual(true, this.Pages.AccountTestAccount.FrameContentIFrame1.SavefooterStatuscontrolImage.IsVisible(), "Save icon not visible");
-            Assert.AreEqual("", this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.ToString(), "footer status not empty");
+            Assert.AreEqual("", this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText, "footer status not empty");
         }
 
         [CodedStep("Click on Owner field")]
@@ -279,7 +277,7 @@ namespace TestProject2
             Assert.IsNotNull(owner);
             HtmlSpan assignLink = owner.Find.ByAttributes<HtmlSpan>("class=ms-crm-Lookup-Item-Read");
             Assert.IsNotNull(assignLink);
-            Assert.AreEqual("crmusr User103", assignLink.InnerText.ToString());
+            Assert.AreEqual("crmusr User103", assignLink.InnerText);
 
         }
 
@@ -356,7 +354,7 @@ namespace TestProject2
             HtmlDiv accountTypeDiv = this.Pages.WorkplaceMenu.FrameContentIFrame1.Find.ById<HtmlDiv>("new_accounttype");
             HtmlDiv accountTypeRefLine = accountTypeDiv.Find.ByExpression<HtmlDiv>("class=ms-crm-Inline-Value");
             Assert.IsNotNull(accountTypeRefLine);
-            Log.WriteLine(accountTypeRefLine.InnerText.ToString());
+            Log.WriteLine(accountTypeRefLine.InnerText);
 
         }
 
@@ -415,11 +413,11 @@ namespace TestProject2
             this.Pages.AccountTestAccount.Save.Click();
             int count = 0;
             // wait for saving to start
-            while (++count < 10 && this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.ToString().Length > 0)
+            while (++count < 10 && this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.Length > 0)
                 System.Threading.Thread.Sleep(1000);
 
             Assert.AreEqual(true, this.Pages.AccountTestAccount.FrameContentIFrame1.SavefooterStatuscontrolImage.IsVisible(), "Save icon not visible");
-            Assert.AreEqual("", this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText.ToString(), "footer status not empty");
+            Assert.AreEqual("", this.Pages.AccountTestAccount.FrameContentIFrame1.CrmFormFooterStatus.InnerText, "footer status not empty");
 
         }
 

@@ -94,8 +94,6 @@ namespace TestProject2
             Random rnd = new Random();
             int row = -1;
 
-            int rowNum = row;
-
 
             System.Threading.Thread.Sleep(2000);
             // Open the right frame 
@@ -110,7 +108,7 @@ namespace TestProject2
 
             IList<HtmlTableRow> rows = gridTable.Find.AllByTagName<HtmlTableRow>("tr");
             Log.WriteLine("Number rows " + rows.Count());
-            if (rowNum < 1)
+            if (row < 1)
             {
                 // because of paging (backend) limited to 50 rows 
                 if (rows.Count < 51)
